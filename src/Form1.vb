@@ -14,46 +14,49 @@ Public Class Form1
     Private Sub ReadFile(ByVal Filepath As String)
         Dim GpdFile As New PackageIO.Reader(Filepath, PackageIO.Endian.Big, 0)
         With GpdFile
-            .Position = 30895
-            TextBoxItem1.Text = GpdFile.ReadInt32
-            .Position = 31399
-            TextBoxItem2.Text = GpdFile.ReadInt32
-            .Position = 31439
-            TextBoxItem3.Text = GpdFile.ReadInt32
-            .Position = 31391
-            TextBoxItem4.Text = GpdFile.ReadInt32
-            .Position = 31407
-            TextBoxItem5.Text = GpdFile.ReadInt32
-            .Position = 31423
-            TextBoxItem6.Text = GpdFile.ReadInt32
-            .Position = 30723
-            TextBoxItem7.Text = GpdFile.ReadInt32
+            Try
+                .Position = 30895
+                TextBoxItem1.Text = GpdFile.ReadInt32
+                .Position = 31399
+                TextBoxItem2.Text = GpdFile.ReadInt32
+                .Position = 31439
+                TextBoxItem3.Text = GpdFile.ReadInt32
+                .Position = 31391
+                TextBoxItem4.Text = GpdFile.ReadInt32
+                .Position = 31407
+                TextBoxItem5.Text = GpdFile.ReadInt32
+                .Position = 31423
+                TextBoxItem6.Text = GpdFile.ReadInt32
+                .Position = 30723
+                TextBoxItem7.Text = GpdFile.ReadInt32
 
-            ' Hangon1 to Hangon8 sit 8 bytes apart from 30835, so counter n is at 30835 + 8 × (n −
-            ' 1). Hangon8 is at 30891, and its four bytes end where Collected Gold starts at
-            ' 30895.
-            .Position = 30835
-            IntegerInput1.Value = GpdFile.ReadInt32
-            .Position = 30843
-            IntegerInput2.Value = GpdFile.ReadInt32
-            .Position = 30851
-            IntegerInput3.Value = GpdFile.ReadInt32
-            .Position = 30859
-            IntegerInput4.Value = GpdFile.ReadInt32
-            .Position = 30867
-            IntegerInput5.Value = GpdFile.ReadInt32
-            .Position = 30875
-            IntegerInput6.Value = GpdFile.ReadInt32
-            .Position = 30883
-            IntegerInput7.Value = GpdFile.ReadInt32
-            .Position = 30891
-            IntegerInput8.Value = GpdFile.ReadInt32
+                ' Hangon1 to Hangon8 sit 8 bytes apart from 30835, so counter n is at 30835 + 8 × (n −
+                ' 1). Hangon8 is at 30891, and its four bytes end where Collected Gold starts at
+                ' 30895.
+                .Position = 30835
+                IntegerInput1.Value = GpdFile.ReadInt32
+                .Position = 30843
+                IntegerInput2.Value = GpdFile.ReadInt32
+                .Position = 30851
+                IntegerInput3.Value = GpdFile.ReadInt32
+                .Position = 30859
+                IntegerInput4.Value = GpdFile.ReadInt32
+                .Position = 30867
+                IntegerInput5.Value = GpdFile.ReadInt32
+                .Position = 30875
+                IntegerInput6.Value = GpdFile.ReadInt32
+                .Position = 30883
+                IntegerInput7.Value = GpdFile.ReadInt32
+                .Position = 30891
+                IntegerInput8.Value = GpdFile.ReadInt32
 
-            ' Total SC lies apart from the other counters, at 9308.
-            .Position = 9308
-            IntegerInput9.Value = GpdFile.ReadInt32
+                ' Total SC lies apart from the other counters, at 9308.
+                .Position = 9308
+                IntegerInput9.Value = GpdFile.ReadInt32
 
-            .Close()
+            Finally
+                .Close()
+            End Try
         End With
     End Sub
 
@@ -65,45 +68,48 @@ Public Class Form1
     Private Sub Writer(ByVal Filepath As String)
         Dim GpdFile As New PackageIO.Writer(Filepath, PackageIO.Endian.Big, 0)
         With GpdFile
-            .Position = 30895
-            ' The text is converted to Integer here, so empty or non-numeric text throws and the
-            ' remaining fields are not written.
-            .WriteInt32(TextBoxItem1.Text)
-            .Position = 31399
-            .WriteInt32(TextBoxItem2.Text)
-            .Position = 31439
-            .WriteInt32(TextBoxItem3.Text)
-            .Position = 31391
-            .WriteInt32(TextBoxItem4.Text)
-            .Position = 31407
-            .WriteInt32(TextBoxItem5.Text)
-            .Position = 31423
+            Try
+                .Position = 30895
+                ' The text is converted to Integer here, so empty or non-numeric text throws and the
+                ' remaining fields are not written.
+                .WriteInt32(TextBoxItem1.Text)
+                .Position = 31399
+                .WriteInt32(TextBoxItem2.Text)
+                .Position = 31439
+                .WriteInt32(TextBoxItem3.Text)
+                .Position = 31391
+                .WriteInt32(TextBoxItem4.Text)
+                .Position = 31407
+                .WriteInt32(TextBoxItem5.Text)
+                .Position = 31423
 
-            .WriteInt32(TextBoxItem6.Text)
-            .Position = 30723
+                .WriteInt32(TextBoxItem6.Text)
+                .Position = 30723
 
-            .WriteInt32(TextBoxItem7.Text)
-            .Position = 30835
-            .WriteInt32(IntegerInput1.Value)
-            .Position = 30843
-            .WriteInt32(IntegerInput2.Value)
-            .Position = 30851
-            .WriteInt32(IntegerInput3.Value)
-            .Position = 30859
-            .WriteInt32(IntegerInput4.Value)
-            .Position = 30867
-            .WriteInt32(IntegerInput5.Value)
-            .Position = 30875
-            .WriteInt32(IntegerInput6.Value)
-            .Position = 30883
-            .WriteInt32(IntegerInput7.Value)
-            .Position = 30891
-            .WriteInt32(IntegerInput8.Value)
+                .WriteInt32(TextBoxItem7.Text)
+                .Position = 30835
+                .WriteInt32(IntegerInput1.Value)
+                .Position = 30843
+                .WriteInt32(IntegerInput2.Value)
+                .Position = 30851
+                .WriteInt32(IntegerInput3.Value)
+                .Position = 30859
+                .WriteInt32(IntegerInput4.Value)
+                .Position = 30867
+                .WriteInt32(IntegerInput5.Value)
+                .Position = 30875
+                .WriteInt32(IntegerInput6.Value)
+                .Position = 30883
+                .WriteInt32(IntegerInput7.Value)
+                .Position = 30891
+                .WriteInt32(IntegerInput8.Value)
 
-            .Position = 9308
-            .WriteInt32(IntegerInput9.Value)
+                .Position = 9308
+                .WriteInt32(IntegerInput9.Value)
 
-            .Close()
+            Finally
+                .Close()
+            End Try
         End With
     End Sub
 
@@ -115,7 +121,12 @@ Public Class Form1
         ' again.
         If OpenGPD.ShowDialog() = DialogResult.OK Then
             Filepath = OpenGPD.FileName
-            ReadFile(Filepath)
+            Try
+                ReadFile(Filepath)
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Critical, "Open")
+                Exit Sub
+            End Try
             ItemPanel1.Enabled = True
             SuperTabControl1.Enabled = True
         Else
@@ -129,7 +140,7 @@ Public Class Form1
         Try
             Writer(Filepath)
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Save")
         End Try
     End Sub
 

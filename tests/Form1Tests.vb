@@ -41,6 +41,25 @@ Public Class Form1Tests
         Invoke(Item & "_Click", Form, EventArgs.Empty)
     End Sub
 
+    ''' <summary>
+    ''' Clicks the item and returns the title of the message box that it shows, closing the box;
+    ''' Nothing if none shows.
+    ''' </summary>
+    Private Function ClickForMessage(ByVal Item As String) As String
+        Dim Title As String = Nothing
+        Dim Timer As New Timer With {.Interval = 100}
+        AddHandler Timer.Tick, Sub()
+                                   For Each Shown As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                       Title = Shown.Text
+                                       Shown.Close()
+                                   Next
+                               End Sub
+        Timer.Start()
+        Click(Item)
+        Timer.Dispose()
+        Return Title
+    End Function
+
     ''' <summary>A file of filler bytes with the values at the offsets, big-endian.</summary>
     Private Function MakeFile(ByVal Values As Integer()) As String
         Dim Bytes(32767) As Byte
@@ -128,7 +147,7 @@ Public Class Form1Tests
         Open(Filepath)
         Enter(Edited)
         TextBox(4).Text = ""
-        Click("ButtonItem3")
+        Assert.Equal("Save", ClickForMessage("ButtonItem3"))
         Assert.Equal(Expected, File.ReadAllBytes(Filepath))
     End Sub
 
@@ -139,7 +158,7 @@ Public Class Form1Tests
         Open(Filepath)
         Click("ButtonItem5")
         Assert.Equal(Enumerable.Repeat("", 7).Concat(Enumerable.Repeat("0", 9)), Fields())
-        Click("ButtonItem3")
+        Assert.Equal("Save", ClickForMessage("ButtonItem3"))
         Assert.Equal(Expected, File.ReadAllBytes(Filepath))
     End Sub
 End Class
