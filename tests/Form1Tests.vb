@@ -135,7 +135,7 @@ Public Class Form1Tests
         Place(Expected, Edited, Offsets.Length)
         Open(Filepath)
         Enter(Edited)
-        Click("ButtonItem3")
+        Assert.Null(ClickForMessage("ButtonItem3"))
         Assert.Equal(Expected, File.ReadAllBytes(Filepath))
     End Sub
 
